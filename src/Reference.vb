@@ -1,3 +1,6 @@
+Option Strict Off
+Option Explicit On
+
 Imports System
 Imports System.ComponentModel
 Imports System.Diagnostics
@@ -1347,3 +1350,360 @@ Partial Public Class remotePD
         End Set
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://cliq.shared.assaabloy.com/ws/data/v2/"),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute()>  _
+Partial Public Class personDetails
+    
+    Private identityField As String
+    
+    Private firstNameField As String
+    
+    Private surnameField As String
+    
+    Private deletedField As Boolean
+    
+    Private tagsField As tags
+    
+    Private anyField() As System.Xml.XmlElement
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property identity() As String
+        Get
+            Return Me.identityField
+        End Get
+        Set
+            Me.identityField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property firstName() As String
+        Get
+            Return Me.firstNameField
+        End Get
+        Set
+            Me.firstNameField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property surname() As String
+        Get
+            Return Me.surnameField
+        End Get
+        Set
+            Me.surnameField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property deleted() As Boolean
+        Get
+            Return Me.deletedField
+        End Get
+        Set
+            Me.deletedField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property tags() As tags
+        Get
+            Return Me.tagsField
+        End Get
+        Set
+            Me.tagsField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlAnyElementAttribute()>  _
+    Public Property Any() As System.Xml.XmlElement()
+        Get
+            Return Me.anyField
+        End Get
+        Set
+            Me.anyField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://cliq.shared.assaabloy.com/ws/data/v2/"),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute()>  _
+Partial Public Class cylinder
+    
+    Private identityField As String
+    
+    Private typeField As elementType
+    
+    Private nameField As String
+    
+    Private markingField As String
+    
+    Private deletedField As Boolean
+    
+    Private anyField() As System.Xml.XmlElement
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property identity() As String
+        Get
+            Return Me.identityField
+        End Get
+        Set
+            Me.identityField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property type() As elementType
+        Get
+            Return Me.typeField
+        End Get
+        Set
+            Me.typeField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property name() As String
+        Get
+            Return Me.nameField
+        End Get
+        Set
+            Me.nameField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property marking() As String
+        Get
+            Return Me.markingField
+        End Get
+        Set
+            Me.markingField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property deleted() As Boolean
+        Get
+            Return Me.deletedField
+        End Get
+        Set
+            Me.deletedField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlAnyElementAttribute()>  _
+    Public Property Any() As System.Xml.XmlElement()
+        Get
+            Return Me.anyField
+        End Get
+        Set
+            Me.anyField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://cliq.shared.assaabloy.com/ws/data/v2/"),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute()>  _
+Partial Public Class cylinderDetails
+    
+    Private identityField As String
+    
+    Private typeField As elementType
+    
+    Private nameField As String
+    
+    Private markingField As String
+    
+    Private deletedField As Boolean
+    
+    Private tagsField As tags
+    
+    Private anyField() As System.Xml.XmlElement
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property identity() As String
+        Get
+            Return Me.identityField
+        End Get
+        Set
+            Me.identityField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property type() As elementType
+        Get
+            Return Me.typeField
+        End Get
+        Set
+            Me.typeField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property name() As String
+        Get
+            Return Me.nameField
+        End Get
+        Set
+            Me.nameField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property marking() As String
+        Get
+            Return Me.markingField
+        End Get
+        Set
+            Me.markingField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property deleted() As Boolean
+        Get
+            Return Me.deletedField
+        End Get
+        Set
+            Me.deletedField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property tags() As tags
+        Get
+            Return Me.tagsField
+        End Get
+        Set
+            Me.tagsField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlAnyElementAttribute()>  _
+    Public Property Any() As System.Xml.XmlElement()
+        Get
+            Return Me.anyField
+        End Get
+        Set
+            Me.anyField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' Members travel as their names in this XML namespace, so renaming one breaks matching with
+''' the service; a value the service sends that is not listed here makes deserialization fail.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://cliq.shared.assaabloy.com/ws/data/v2/")>  _
+Public Enum resultCode
+    
+    SUCCESS
+    
+    KEY_LEFT_IN_LOCK
+    
+    KEY_REMOVED
+    
+    FAILURE
+    
+    NOT_IN_SCHEDULE
+    
+    TIME_NOT_SET
+    
+    UNKNOWN
+    
+    ACCESS_GRANTED
+    
+    ACCESS_DENIED
+End Enum
+
+''' <summary>
+''' Same rule as resultCode: names, not numbers, cross the wire.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://cliq.shared.assaabloy.com/ws/data/v2/")>  _
+Public Enum whereAt
+    
+    IN_STOCK
+    
+    HANDED_OUT
+    
+    LOST
+End Enum
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://cliq.shared.assaabloy.com/ws/data/v2/")>  _
+Public Enum elementType
+    
+    KEY
+    
+    CYLINDER
+End Enum
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://cliq.shared.assaabloy.com/ws/data/v2/")>  _
+Public Enum commandCode
+    
+    OPEN
+    
+    CLOSE
+End Enum
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://cliq.shared.assaabloy.com/ws/data/v2/")>  _
+Public Enum keyValidityType
+    
+    ALWAYS_VALID
+    
+    FROM_TO
+    
+    REVALIDATION
+End Enum
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://cliq.shared.assaabloy.com/ws/data/v2/")>  _
+Public Enum keyUpdateType
+    
+    ACCESS
+    
+    VALIDITY
+End Enum
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://cliq.shared.assaabloy.com/ws/data/v2/")>  _
+Public Enum operationalStatus
+    
+    OPERATIONAL
+    
+    BROKEN
+End Enum
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.5476"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://cliq.shared.assaabloy.com/ws/data/v2/")>  _
+Public Enum PdType
+    
+    WALL
+    
+    MOBILE
+End Enum
