@@ -33,7 +33,11 @@ Public Class QueryServer
             Catch When Not listener.IsListening
                 Return
             End Try
-            Answer(context)
+            Try
+                Answer(context)
+            Catch ex As IOException
+                ' The client hung up before its answer was written; serve the next one.
+            End Try
         End While
     End Sub
 
@@ -108,7 +112,7 @@ Public Class QueryServer
     End Function
 
     ' The entries of one identity's trail whose creationDate lies within the interval, inclusive,
-    ' compared as ISO 8601 text.
+    ' compared as ISO 8601 text; a to without a time of day takes in that whole day.
     Private Function AuditTrail(ByVal identity As String, ByVal interval As XmlElement) As List(Of XmlElement)
         Dim trail As XmlElement = data.DocumentElement.SelectNodes("auditTrail").Cast(Of XmlElement)().FirstOrDefault(Function(t) t.GetAttribute("identity") = identity)
         If trail Is Nothing Then Throw New ArgumentException("No audit trail for identity " & identity)
@@ -117,7 +121,7 @@ Public Class QueryServer
         Dim result As XmlElement = data.CreateElement("auditTrail")
         For Each entry As XmlElement In trail.SelectNodes("*")
             Dim created As String = entry.Item("creationDate").InnerText
-            If String.CompareOrdinal(created, from) >= 0 AndAlso String.CompareOrdinal(created, [to]) <= 0 Then
+            If String.CompareOrdinal(created, from) >= 0 AndAlso String.CompareOrdinal(created, 0, [to], 0, [to].Length) <= 0 Then
                 result.AppendChild(entry.Clone())
             End If
         Next

@@ -114,6 +114,7 @@ Public Class OperationTests
         Assert.Equal(resultCode.ACCESS_GRANTED, CType(trail.Items(0), normalAuditTrailEntry).resultCode)
         Dim foreign = CType(trail.Items(1), foreignAuditTrailEntry)
         Assert.Equal("E-2 Partner Locks MKS-77 3 12 4051", String.Join(" ", foreign.entryIdentity, foreign.company, foreign.mks, foreign.fCode, foreign.group, foreign.uid))
+        Assert.Equal(2, service.getKeyAuditTrail("K-2001", Interval("2026-11-02", "2026-11-15")).Items.Length)
     End Sub
 
     <Fact>
